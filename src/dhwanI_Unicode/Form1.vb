@@ -469,7 +469,7 @@ Namespace dhwanI_Unicode
       End If
       ' The converter output is read as space-separated hex tokens. Replacing 0x with &H lets CInt
       ' parse them, for example "0x41" becomes "&H41", which is 65, giving ChrW(65).
-      If sTextOut.IndexOf(" ") > 1 Then
+      If sTextOut <> "" Then
         temp = sTextOut.Split(" ")
         iLoopLimit = temp.Length()
         sTextOut = ""

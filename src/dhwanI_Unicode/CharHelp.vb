@@ -35,16 +35,20 @@ Namespace dhwanI_Unicode
         listBoxItrans.Items.Add(sKey)
         listBoxOdia.Items.Add(sOdia)
       Next
+      ' One font for both lists keeps their rows the same height
+      listBoxItrans.Font = My.Settings.OdiaFont
       listBoxOdia.Font = My.Settings.OdiaFont
     End Sub
 
     ' A row picked in one list is picked in the other
     Private Sub listBoxItrans_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles listBoxItrans.SelectedIndexChanged
       listBoxOdia.SelectedIndex = listBoxItrans.SelectedIndex
+      listBoxOdia.TopIndex = listBoxItrans.TopIndex
     End Sub
 
     Private Sub listBoxOdia_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles listBoxOdia.SelectedIndexChanged
       listBoxItrans.SelectedIndex = listBoxOdia.SelectedIndex
+      listBoxItrans.TopIndex = listBoxOdia.TopIndex
     End Sub
 
     ' The window is shared through appMgr, so closing it only hides it for the next Show

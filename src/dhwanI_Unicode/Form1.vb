@@ -172,6 +172,7 @@ Namespace dhwanI_Unicode
       wrtr.WriteLine(Data)
       wrtr.Flush()
       Me.Text = NewFileName
+      mbDirty = False
 
       wrtr.Close()
 
@@ -192,6 +193,7 @@ Namespace dhwanI_Unicode
       ' empty-result path.
       Me.textBox_input.Text = ""
       Me.Text = "Untiteled-dhwanI_Unicode"
+      mbDirty = False
     End Sub
 
 
@@ -272,6 +274,7 @@ Namespace dhwanI_Unicode
         textBox_input.Text = Data
 
         Me.Text = NewFileName
+        mbDirty = False
         newStream.Close()
 
       Catch exp As Exception

@@ -9,9 +9,12 @@ Namespace dhwanI_Unicode
     ' Searches the main window's input pane from the end of its current selection onward
     Private Sub btnFindNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFindNext.Click
       Dim textBox As RichTextBox = My.Forms.Form1.textBox_input
-      If textBox.Find(txtFind.Text, textBox.SelectionStart + textBox.SelectionLength, RichTextBoxFinds.None) < 0 Then
+      Dim iFound As Integer = textBox.Find(txtFind.Text, textBox.SelectionStart + textBox.SelectionLength, RichTextBoxFinds.None)
+      If iFound < 0 Then
         MsgBox("Cannot find """ & txtFind.Text & """", MsgBoxStyle.Information)
       Else
+        ' Mono's Find gives the index of the match without selecting it
+        textBox.Select(iFound, txtFind.Text.Length)
         textBox.ScrollToCaret()
       End If
     End Sub

@@ -12,6 +12,11 @@ Namespace My
 
     Private Shared Sub AutoSaveSettings(ByVal sender As Global.System.Object, ByVal e As Global.System.EventArgs)
       If My.Application.SaveMySettingsOnExit Then
+        ' Mono writes a setting that still holds its default as an empty value, which loads back
+        ' as an empty Color; assigning each value to itself makes it write the value.
+        For Each value As Global.System.Configuration.SettingsPropertyValue In My.Settings.PropertyValues
+          value.PropertyValue = value.PropertyValue
+        Next
         My.Settings.Save()
       End If
     End Sub

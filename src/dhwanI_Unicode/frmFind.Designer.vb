@@ -57,7 +57,6 @@ Namespace dhwanI_Unicode
       Me.Name = "frmFind"
       Me.ShowInTaskbar = False
       Me.Text = "Find"
-      Me.TopMost = True
       Me.ResumeLayout(False)
       Me.PerformLayout()
 

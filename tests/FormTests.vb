@@ -148,4 +148,60 @@ Public Class FormTests
     form.Menu.MenuItems(4).MenuItems(2).PerformClick()
     Assert.Equal("dhwanIUnicode" & vbCrLf & "Version 1.0.0.0", text)
   End Sub
+  <Fact>
+  Public Sub ExitWithUnsavedChangesAsksAndNoKeepsTheWindow()
+    Dim form = MainForm()
+    form.textBox_input.Text = "ka"
+    WhenOpen(Of Form)(Sub(dialog) dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "No").PerformClick())
+    form.Menu.MenuItems(0).MenuItems(8).PerformClick()
+    Assert.True(form.Visible)
+    Assert.Equal("ka", form.textBox_input.Text)
+  End Sub
+
+  <Fact>
+  Public Sub EditCutAndPasteActOnTheInputPane()
+    Dim form = MainForm()
+    form.textBox_input.Text = "namaskAra"
+    form.Menu.MenuItems(1).MenuItems(9).PerformClick()
+    form.Menu.MenuItems(1).MenuItems(2).PerformClick()
+    Assert.Equal("", form.textBox_input.Text)
+    Assert.Equal("", form.textBox_output.Text)
+    form.Menu.MenuItems(1).MenuItems(4).PerformClick()
+    ' Mono pastes through RTF, which ends the text with a line end
+    Assert.Equal("namaskAra", form.textBox_input.Text.TrimEnd())
+  End Sub
+
+  <Fact>
+  Public Sub WordWrapTogglesBothPanes()
+    Dim form = MainForm()
+    Dim wrapped As Boolean = form.textBox_input.WordWrap
+    form.Menu.MenuItems(2).MenuItems(0).PerformClick()
+    Assert.Equal(Not wrapped, form.textBox_input.WordWrap)
+    Assert.Equal(Not wrapped, form.textBox_output.WordWrap)
+    form.Menu.MenuItems(2).MenuItems(0).PerformClick()
+  End Sub
+
+  ' Opens the context menu on a pane as a right click does, through the pane's WM_CONTEXTMENU
+  Private Shared Sub RightClick(ByVal pane As Control)
+    Dim message As Message = Message.Create(pane.Handle, &H7B, pane.Handle, New IntPtr(-1))
+    GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pane, {message})
+  End Sub
+
+  <Fact>
+  Public Sub ContextMenuActsOnTheClickedPane()
+    Dim form = MainForm()
+    form.textBox_input.Text = "namaskAra" & vbLf & "oDiA"
+    form.textBox_input.Select(12, 0)
+    ' Locate from the input pane highlights the caret's line, the second, in the output pane
+    RightClick(form.textBox_input)
+    form.cmenuLocate.PerformClick()
+    Assert.Equal(form.textBox_output.GetFirstCharIndexFromLine(1), form.textBox_output.SelectionStart)
+    Assert.Equal(form.textBox_output.Lines(1).Length, form.textBox_output.SelectionLength)
+    Assert.Equal(Global.dhwanI_Unicode.My.MySettings.Default.OdiaFontSelectionColor, form.textBox_output.SelectionColor)
+    ' Select All from the output pane selects the output pane
+    RightClick(form.textBox_output)
+    form.cmenuSelectAll.PerformClick()
+    Assert.Equal(form.textBox_output.Text, form.textBox_output.SelectedText)
+  End Sub
+
 End Class

@@ -66,6 +66,15 @@ Public Class FormTests
     Assert.Equal(path, form.Text)
     Assert.Equal("namaskAra" & vbLf, form.textBox_input.Text)
     Assert.Equal(namaskAra, form.textBox_output.Lines(0))
+    ' Open again, answered Yes to the unsaved-data question and then cancelled, keeps the edits
+    form.textBox_input.Text = "oDiA"
+    WhenOpen(Of Form)(Sub(message)
+                        message.Controls.OfType(Of Button).First(Function(b) b.Text = "Yes").PerformClick()
+                        WhenOpen(Of Form)(Sub(dialog) dialog.CancelButton.PerformClick())
+                      End Sub)
+    form.ToolStripButtonFileOpen.PerformClick()
+    Assert.Equal("oDiA", form.textBox_input.Text)
+    Assert.Equal(path, form.Text)
   End Sub
 
   <Fact>

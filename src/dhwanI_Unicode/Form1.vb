@@ -239,7 +239,7 @@ Namespace dhwanI_Unicode
       Dim intentionofUser As MsgBoxResult
       Dim NewFileName As String
       Dim byteread As Integer
-      Dim newStream As Stream
+      Dim newStream As Stream = Nothing
       Dim newStreamReader As StreamReader
       Dim Data As String
 
@@ -253,9 +253,11 @@ Namespace dhwanI_Unicode
 
 
       Try
-        ' The dialog result is not checked; on Cancel, OpenFile throws and the empty Catch leaves
-        ' the current text and title unchanged.
-        openFileDialog1.ShowDialog()
+        ' On Cancel the current text and title stay unchanged; the dialog keeps the last file name,
+        ' so opening it anyway would reload that file over the user's edits.
+        If openFileDialog1.ShowDialog() <> DialogResult.OK Then
+          Exit Sub
+        End If
 
         NewFileName = openFileDialog1.FileName
         newStream = openFileDialog1.OpenFile()
@@ -278,7 +280,9 @@ Namespace dhwanI_Unicode
         newStream.Close()
 
       Catch exp As Exception
-
+        ' A file that cannot be opened or read is reported, and a stream already open is closed.
+        If Not newStream Is Nothing Then newStream.Close()
+        MsgBox(exp.Message)
       End Try
 
     End Sub

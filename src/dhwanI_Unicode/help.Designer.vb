@@ -4,7 +4,7 @@ Namespace dhwanI_Unicode
 
 #Region " Windows Form Designer generated code "
 
-    Protected Overloads Sub Dispose(ByVal disposing As Boolean)
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
       If disposing Then
         If Not (components Is Nothing) Then
           components.Dispose()

@@ -86,20 +86,20 @@ Public Class FormTests
                                  dialog.checkBoxShowJuktakhyara.Checked = False
                                  dialog.btnOK.PerformClick()
                                End Sub)
-    form.MenuItem8.PerformClick()
+    form.MenuItem_preferences.PerformClick()
     Dim separated As String = ChrW(&HB28) & zwnj & ChrW(&HB2E) & zwnj & ChrW(&HB38) & ChrW(&HB4D) & zwnj & ChrW(&HB15) & ChrW(&HB3E) & zwnj & ChrW(&HB30) & zwnj
     Assert.Equal(separated, form.textBox_output.Text)
     WhenOpen(Of frmPreference)(Sub(dialog)
                                  dialog.checkBoxShowJuktakhyara.Checked = True
                                  dialog.btnCancel.PerformClick()
                                End Sub)
-    form.MenuItem8.PerformClick()
+    form.MenuItem_preferences.PerformClick()
     Assert.Equal(separated, form.textBox_output.Text)
     WhenOpen(Of frmPreference)(Sub(dialog)
                                  dialog.checkBoxShowJuktakhyara.Checked = True
                                  dialog.btnOK.PerformClick()
                                End Sub)
-    form.MenuItem8.PerformClick()
+    form.MenuItem_preferences.PerformClick()
     Assert.Equal(namaskAra, form.textBox_output.Text)
   End Sub
 

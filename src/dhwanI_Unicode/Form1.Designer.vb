@@ -65,7 +65,7 @@ Namespace dhwanI_Unicode
     Friend WithEvents ContextMenuStripOdia As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents cmenuSelectAll As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cmenuCopy As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem8 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem_preferences As System.Windows.Forms.MenuItem
     Friend WithEvents cmenuLocate As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
@@ -112,7 +112,7 @@ Namespace dhwanI_Unicode
       Me.menuItem_format = New System.Windows.Forms.MenuItem
       Me.menuItem_font = New System.Windows.Forms.MenuItem
       Me.MenuItem_OdiaFont = New System.Windows.Forms.MenuItem
-      Me.MenuItem8 = New System.Windows.Forms.MenuItem
+      Me.MenuItem_preferences = New System.Windows.Forms.MenuItem
       Me.statusBar1 = New System.Windows.Forms.StatusBar
       Me.fontDialog1 = New System.Windows.Forms.FontDialog
       Me.openFileDialog1 = New System.Windows.Forms.OpenFileDialog
@@ -237,7 +237,7 @@ Namespace dhwanI_Unicode
       '
       'mainMenu1
       '
-      Me.mainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.menuItem_file, Me.menuItem_edit, Me.menuItem_format, Me.MenuItem8, Me.menuItem_help})
+      Me.mainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.menuItem_file, Me.menuItem_edit, Me.menuItem_format, Me.MenuItem_preferences, Me.menuItem_help})
       '
       'menuItem_edit
       '
@@ -296,10 +296,10 @@ Namespace dhwanI_Unicode
       Me.MenuItem_OdiaFont.Index = 2
       resources.ApplyResources(Me.MenuItem_OdiaFont, "MenuItem_OdiaFont")
       '
-      'MenuItem8
+      'MenuItem_preferences
       '
-      Me.MenuItem8.Index = 3
-      resources.ApplyResources(Me.MenuItem8, "MenuItem8")
+      Me.MenuItem_preferences.Index = 3
+      resources.ApplyResources(Me.MenuItem_preferences, "MenuItem_preferences")
       '
       'statusBar1
       '

@@ -631,7 +631,7 @@ abc:
 #End Region
 
 #Region "User Preference"
-    Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
+    Private Sub MenuItem_preferences_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem_preferences.Click
       ' When we show the Preference form with ShowDialog() functiomnality 
       ' the code below does not execute until the user closes the form from 
       ' Preference module.

@@ -469,10 +469,10 @@ Namespace dhwanI_Unicode
       sTextIn = textBox_input.Text
       ' there should not be any white spaces in the beginning
       sTextOut = Trim(appMgr.m_oClsOri.iTransToOdia(sTextIn))
-      ' An empty conversion still falls through to the menu and highlight code at abc.
+      ' An empty conversion still falls through to the menu and highlight code below.
       If Trim(sTextOut) = "" Then
         Me.textBox_output.Text = ""
-        GoTo abc
+        GoTo updateMenusAndHighlight
       End If
       ' The converter output is read as space-separated hex tokens. Replacing 0x with &H lets CInt
       ' parse them, for example "0x41" becomes "&H41", which is 65, giving ChrW(65).
@@ -486,7 +486,7 @@ Namespace dhwanI_Unicode
         Next
         Me.textBox_output.Text = sTextOut
       End If
-abc:
+updateMenusAndHighlight:
 
       ' just to enable copy cut and -paste 
       ' In future we want to diasbale the user from modifying the textbox bue still would like him/her to be 

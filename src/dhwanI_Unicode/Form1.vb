@@ -399,16 +399,12 @@ Namespace dhwanI_Unicode
     End Sub
 
     Private Sub MenuItem_charHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem_charHelp.Click
-      Dim myCharHelp As CharHelp
-
-      myCharHelp = appMgr.m_charHelp
       ' At this point the character hash table might have been changed by the user , so just to be shure I set it again
       appMgr.m_charHelp.odiaHashTable = htItransOriMap
       ' Also repopulate the charhelp form in caser of top hashtable table was not populated before the charhelp form opens and something had to be read from the keymap file
       appMgr.m_charHelp.populateTheListBoxes()
 
       appMgr.m_charHelp.Show()
-      myCharHelp = Nothing
 
     End Sub
 
@@ -527,10 +523,7 @@ updateMenusAndHighlight:
       Me.textBox_output.ScrollToCaret()
 
       ' Pl note That  -2 because of 2 additional extrac lines at the top which contects html and body begin tags 
-      Dim i As Long
-      i = currentline - 2
-
-      appMgr.SendMessage(textBox_output.Handle, 182, 0, i)
+      appMgr.SendMessage(textBox_output.Handle, 182, 0, currentline - 2)
 
 
       ' Scroll the body text box so that the cuurent Page at which the english translation starts
@@ -677,11 +670,9 @@ updateMenusAndHighlight:
       targetTextBox.ScrollToCaret()
 
 
-      Dim i As Long
       '' Scroll the body text box so that the cuurent Page at which the english translation starts
       '' takes up the first line of the body text box
-      i = currentline - 2
-      appMgr.SendMessage(targetTextBox.Handle, 182, 0, i)
+      appMgr.SendMessage(targetTextBox.Handle, 182, 0, currentline - 2)
 
       ' The same line number is used in both panes, so the highlighted lines only correspond while
       ' the panes stay line-aligned.
@@ -792,10 +783,9 @@ updateMenusAndHighlight:
 
       ' Now we've set the structure, send the input to the operating system.
 
-      Dim iRc As Integer
       ' One MOUSEINPUT structure is sent, and its size comes from Marshal.SizeOf so that it
       ' matches the marshalled layout.
-      iRc = appMgr.SendInput(1, tMouse, System.Runtime.InteropServices.Marshal.SizeOf(tMouse))
+      appMgr.SendInput(1, tMouse, System.Runtime.InteropServices.Marshal.SizeOf(tMouse))
 
     End Sub
 
